@@ -1,0 +1,84 @@
+Option Strict On
+Partial Public Class frmOptions
+
+    Public Sub New()
+        MyBase.New()
+
+        'This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+    End Sub
+
+    Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
+        Me.Close()
+    End Sub
+
+    Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
+
+        ' Options is updated before the check, so an entry rejected below still changes the
+        ' in-memory values; only SaveOptions is skipped.
+        Options.BlastExeDir = txtBlast.Text.Trim
+        Options.ClustalwExeDir = txtClustalw.Text.Trim
+        Options.PrimerExeDir = txtPrimer.Text.Trim
+        ' check text boxes and save options
+
+        If Options.PrimerExeDir = "" Or Options.BlastExeDir = "" Or Options.ClustalwExeDir = "" Then
+            ' Trim ran first, so a path of only spaces counts as empty here. The form stays open
+            ' so the user can complete it.
+            MessageBox.Show("All paths to external applications have to be defined first" + ControlChars.CrLf + "before you can use iQDD.", "Missing information", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        Else
+            Options.SaveOptions()
+            Me.Close()
+        End If
+    End Sub
+
+    Private Sub cmdBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBrowse.Click
+
+        Dim frmDir As New FolderBrowserDialog
+
+
+        frmDir.Description = "Please select the directory containing the Blast application..."
+        If frmDir.ShowDialog() = DialogResult.OK Then
+            ' A browsed path always gets a trailing backslash. Typed paths are kept as entered and
+            ' may lack it.
+            Me.txtBlast.Text = frmDir.SelectedPath + "\"
+        End If
+
+
+    End Sub
+
+    ''' <summary>
+    ''' This button fills the Clustalw path.
+    ''' </summary>
+    Private Sub cmdBrowseOuptut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBrowseOuptut.Click
+
+        Dim frmDir As New FolderBrowserDialog
+
+        frmDir.Description = "Please select the directory containing the Clustalw application..."
+        If frmDir.ShowDialog() = DialogResult.OK Then
+            Me.txtClustalw.Text = frmDir.SelectedPath + "\"
+        End If
+
+    End Sub
+
+    Private Sub frmOptions_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        txtBlast.Text = Options.BlastExeDir
+        txtClustalw.Text = Options.ClustalwExeDir
+        txtPrimer.Text = Options.PrimerExeDir
+
+    End Sub
+
+    ''' <summary>
+    ''' This button fills the Primer path.
+    ''' </summary>
+    Private Sub cmdBrowseModelTest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBrowseModelTest.Click
+        Dim frmDir As New FolderBrowserDialog
+
+        frmDir.Description = "Please select the directory containing the Primer application..."
+        If frmDir.ShowDialog() = DialogResult.OK Then
+            Me.txtPrimer.Text = frmDir.SelectedPath + "\"
+        End If
+
+    End Sub
+End Class
