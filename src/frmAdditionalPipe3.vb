@@ -99,9 +99,9 @@ Public Class frmAdditionalPipe3
             Pipe3Set.txtPrimerMaxPolyX = txtPrimerMaxPolyX.Text
             Pipe3Set.txtMaxNumRecursiveRun = txtMaxNumRecursiveRun.Text
 
-            ' Hide keeps this form instance and its text boxes, so if it is shown again the last
-            ' entries are still there.
-            Me.Hide()
+            ' Ending the dialog keeps this form instance and its text boxes, so if it is shown again
+            ' the last entries are still there.
+            Me.DialogResult = DialogResult.OK
         End If
     End Sub
 
@@ -109,7 +109,7 @@ Public Class frmAdditionalPipe3
 
         ' Nothing is written to Pipe3Set, but any edits stay in the text boxes of this hidden
         ' instance.
-        Me.Hide()
+        Me.DialogResult = DialogResult.Cancel
 
     End Sub
 End Class

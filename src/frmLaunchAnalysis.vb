@@ -5,7 +5,7 @@ Public Class frmLaunchAnalysis
     Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
         ' Cancel clears all three flags, so the pipeline runs no step.
         Main.MustRunPipe1 = False : Main.MustRunPipe2 = False : Main.MustRunPipe3 = False
-        Me.Hide()
+        Me.DialogResult = DialogResult.Cancel
     End Sub
 
     Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
@@ -48,7 +48,7 @@ Public Class frmLaunchAnalysis
         End If
 
         ' On any failed check the dialog stays open so the user can change the ticks.
-        If CanGoFurther Then Me.Hide()
+        If CanGoFurther Then Me.DialogResult = DialogResult.OK
     End Sub
 
     Private Sub frmLaunchAnalysis_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load

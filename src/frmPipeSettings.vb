@@ -35,7 +35,7 @@ Public Class frmPipeSettings
 
         ' Cancel stores nothing, but the boxes keep whatever was typed, since the hidden form is
         ' not reset.
-        Me.Hide()
+        Me.DialogResult = DialogResult.Cancel
 
     End Sub
 
@@ -165,9 +165,9 @@ Public Class frmPipeSettings
             ' three sets were filled from a valid form.
             SettingsSet = True
 
-            ' Hiding keeps the form instance and its control values, so reopening shows the last
-            ' entries.
-            Me.Hide()
+            ' Ending the dialog keeps the form instance and its control values, so reopening shows
+            ' the last entries.
+            Me.DialogResult = DialogResult.OK
 
         End If
 
