@@ -59,7 +59,7 @@ Public Class frmLaunchAnalysis
     Private Sub cmdChangeProject_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdChangeProject.Click
         ' The settings dialog may change ProjectPath, so the label and checkbox state are
         ' refreshed after it closes.
-        frmPipeSettings.ShowDialog()
+        myFrmPipeSettings.ShowDialog()
         lblProject.Text = ProjectPath 'rewrite the path to the project
         CheckPossibleAnalysis() 'check if it is possible to run some steps
     End Sub

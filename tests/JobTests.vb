@@ -5,16 +5,6 @@
 ''' </summary>
 Public Class JobTests
 
-    ' The handlers are private; the program reaches them through a click.
-    Private Shared Sub Click(ByVal form As Form, ByVal handler As String)
-        form.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
-            .Invoke(form, New Object() {Nothing, EventArgs.Empty})
-    End Sub
-
-    Private Shared Function SettingsLines(ByVal name As String) As String()
-        Return File.ReadAllLines(Application.StartupPath & "\" & name)
-    End Function
-
     <Fact>
     Public Sub Preferences_AreSavedAndLoadedAgain_AndMissingIniLeavesThemEmpty()
         Options.BlastExeDir = "/opt/blast/"
