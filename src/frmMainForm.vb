@@ -74,6 +74,8 @@ Public Class frmMainForm
 
     Private Sub mnuPrintPreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPrintPreview.Click
         PrintPreviewDialog1.ShowDialog()
+        ' Mono's preview leaves its own controller on the document; Print would then only preview.
+        PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
     End Sub
 
     Private Sub frmMain_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
