@@ -61,11 +61,11 @@ sub write_fasta {
 }
 
 # The leftmost tandem repeat of a motif of length k repeated at least $min{k} times, as
-# (start, motif, count), or nothing.
+# (start, motif, count), or nothing; at one start the shortest motif wins.
 sub find_repeat {
     my ($seq, %min) = @_;
     my @found;
-    for my $k (keys %min) {
+    for my $k (sort { $a <=> $b } keys %min) {
         my $n = $min{$k};
         next if $n < 1 or $n * $k > length $seq;
         next unless $seq =~ /(([ACGT]{$k})\2{@{[$n - 1]},})/i;
