@@ -25,7 +25,10 @@ Friend Class QDDClass
       fsize = LOF(file)
       If fsize > lastsize Then
         Try
-          Contents = InputString(file, fsize - lastsize)
+          ' A character may take more than one byte, so characters are read up to the size seen.
+          Do While Seek(file) <= fsize
+            Contents = Contents & InputString(file, 1)
+          Loop
         Catch
         End Try
         If Len(Contents) > 0 Then
@@ -45,7 +48,7 @@ Friend Class QDDClass
             ' In hidden mode, output is collected instead of displayed.
             hiddenresults = hiddenresults & Contents
           End If
-          lastsize = lastsize + Len(Contents)
+          lastsize = Seek(file) - 1
           ' The marker stops the process and returns to idle; any other new output keeps the busy
           ' state.
           If Not idle And monitor = "Analysis is finished" Then
@@ -90,6 +93,11 @@ Friend Class QDDClass
 
     Public Function Launch(ByVal QDDloc As String, ByVal message As String) As Boolean
         Dim ret As Boolean = False
+        ' Pumps messages until any previous run has gone idle, so that its end stops only itself.
+        While Not idle
+            Application.DoEvents()
+        End While
+        If Not QDDProcess Is Nothing Then QDDProcess.Dispose()
         QDDProcess = New Process
         QDDProcess.StartInfo.FileName = "perl"
         QDDProcess.StartInfo.Arguments = " """ & QDDloc & """"
@@ -97,13 +105,11 @@ Friend Class QDDClass
         QDDProcess.StartInfo.CreateNoWindow = True
         QDDProcess.StartInfo.RedirectStandardInput = True
         donemessage = message
+        ' The log of an earlier run goes first, so that the monitor reads only the new one.
+        DeleteFile(logfilename)
         QDDProcess.Start()
         ret = True
         If ret Then
-            ' Pumps messages until any previous run has gone idle.
-            While Not idle
-                Application.DoEvents()
-            End While
             SetIdle(False)
             StartMonitor()
         Else

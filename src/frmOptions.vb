@@ -15,18 +15,16 @@ Partial Public Class frmOptions
 
     Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
 
-        ' Options is updated before the check, so an entry rejected below still changes the
-        ' in-memory values; only SaveOptions is skipped.
-        Options.BlastExeDir = txtBlast.Text.Trim
-        Options.ClustalwExeDir = txtClustalw.Text.Trim
-        Options.PrimerExeDir = txtPrimer.Text.Trim
         ' check text boxes and save options
 
-        If Options.PrimerExeDir = "" Or Options.BlastExeDir = "" Or Options.ClustalwExeDir = "" Then
-            ' Trim ran first, so a path of only spaces counts as empty here. The form stays open
+        If txtPrimer.Text.Trim = "" Or txtBlast.Text.Trim = "" Or txtClustalw.Text.Trim = "" Then
+            ' A path of only spaces counts as empty here. The form stays open
             ' so the user can complete it.
             MessageBox.Show("All paths to external applications have to be defined first" + ControlChars.CrLf + "before you can use iQDD.", "Missing information", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Else
+            Options.BlastExeDir = txtBlast.Text.Trim
+            Options.ClustalwExeDir = txtClustalw.Text.Trim
+            Options.PrimerExeDir = txtPrimer.Text.Trim
             Options.SaveOptions()
             Me.Close()
         End If

@@ -48,7 +48,7 @@ Public Class frmPipeSettings
         If txtProjectPath.Text = "" Or FolderExists(txtProjectPath.Text) = False Then
             MessageBox.Show("You must enter a valid path for your project", "Missing information", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
 
-        ElseIf Safeval(txtMinSeqLength.Text) < 0 Or Safeval(txtMinSeqLength.Text) > 10000 Then
+        ElseIf Safeval(txtMinSeqLength.Text) < 1 Or Safeval(txtMinSeqLength.Text) > 10000 Then
             MessageBox.Show("The minimum sequence length must range between 1 and 10000", "Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
 
         ElseIf chkUseMonobase.Checked = True And (Safeval(txtMinNumMonobase.Text) < 1 Or Safeval(txtMinNumMonobase.Text) > 10000000) Then

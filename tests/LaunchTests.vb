@@ -28,6 +28,43 @@ Public Class LaunchTests
     End Sub
 
     <Fact>
+    Public Sub Launch_ShowsOnlyTheNewRun_WhenTheLogOfAnEarlierRunIsStillThere()
+        ' The new run opens its log a while after it starts, as a slow start would.
+        Dim script As String = WriteScript(IO.Path.GetTempFileName(), "print $log ""new run\r\nAnalysis is finished"";")
+        File.WriteAllText(script, "sleep 1; " & File.ReadAllText(script))
+        File.WriteAllText(Application.StartupPath & "\logfile.log", "old run" & vbCrLf & "Analysis is finished")
+        Using form As New Form, log As New RichTextBox
+            form.Controls.Add(log)
+            Dim qdd As New QDDClass(log)
+
+            qdd.Launch(script, "step done")
+
+            Assert.True(WaitFor(Function() log.Text.Contains("step done")))
+            Assert.Contains("new run", log.Text)
+            Assert.DoesNotContain("old run", log.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Launch_WhileARunIsBusy_StartsTheNewRunWhenTheBusyOneEnds()
+        Dim second As String = WriteScript(IO.Path.GetTempFileName(), "print $log ""second run\r\nAnalysis is finished"";")
+        File.WriteAllText(second, "sleep 2; " & File.ReadAllText(second))
+        Dim first As String = WriteScript(IO.Path.GetTempFileName(),
+            "print $log ""first run\r\n""; sleep 1; print $log ""Analysis is finished"";")
+        Using form As New Form, log As New RichTextBox
+            form.Controls.Add(log)
+            Dim qdd As New QDDClass(log)
+            qdd.Launch(first, "first done")
+
+            qdd.Launch(second, "second done")
+
+            Assert.True(WaitFor(Function() log.Text.Contains("second done")))
+            Assert.Contains("first run" & vbCrLf & "first done", log.Text)
+            Assert.Contains("second run" & vbCrLf & "second done", log.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub LaunchOk_SetsTheFlagsOfTheChosenSteps_WhenTheirFoldersAllowThem()
         Dim form As frmLaunchAnalysis = Main.myFrmLaunchAnalysis
 
