@@ -24,13 +24,15 @@ Friend Class QDDClass
       Dim monitor As String
       fsize = LOF(file)
       If fsize > lastsize Then
+        Dim chunk As New System.Text.StringBuilder
         Try
           ' A character may take more than one byte, so characters are read up to the size seen.
           Do While Seek(file) <= fsize
-            Contents = Contents & InputString(file, 1)
+            chunk.Append(InputString(file, 1))
           Loop
         Catch
         End Try
+        Contents = chunk.ToString
         If Len(Contents) > 0 Then
           ' The marker is 20 characters long, so it is detected only when it ends a chunk.
           monitor = VB.Right(Contents, 20)

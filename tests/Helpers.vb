@@ -13,7 +13,6 @@ Module Helpers
     ' A Perl script that writes the given statements' output to the log QDDClass reads.
     Function WriteScript(ByVal path As String, ByVal statements As String) As String
         Dim logFile As String = Application.StartupPath & "\logfile.log"
-        Files.DeleteFile(logFile)
         File.WriteAllText(path, "open(my $log, '>', '" & IO.Path.GetFullPath(logFile) & "') or die; $log->autoflush(1);" & vbLf & statements & vbLf)
         Return path
     End Function
