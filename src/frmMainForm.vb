@@ -144,13 +144,13 @@ Public Class frmMainForm
         End If
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStartAnalysis.Click
+    Private Sub btnStartAnalysis_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStartAnalysis.Click
         myFrmLaunchAnalysis.ShowDialog()
         ' Only the first pending step starts here; later steps are chained from QDDSwitch.
         NextPipe()
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAnalysisOptions.Click
+    Private Sub btnAnalysisOptions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAnalysisOptions.Click
         myFrmPipeSettings.ShowDialog()
         ' Re-evaluates SettingsSet so the start button can become enabled after the options
         ' dialog.

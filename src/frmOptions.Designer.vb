@@ -21,11 +21,11 @@ Partial Public Class frmOptions
     Friend WithEvents cmdBrowse As System.Windows.Forms.Button
     Friend WithEvents cmdOK As System.Windows.Forms.Button
     Friend WithEvents cmdCancel As System.Windows.Forms.Button
-    Friend WithEvents cmdBrowseOuptut As System.Windows.Forms.Button
+    Friend WithEvents cmdBrowseClustalw As System.Windows.Forms.Button
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents txtBlast As System.Windows.Forms.TextBox
     Friend WithEvents txtClustalw As System.Windows.Forms.TextBox
-    Friend WithEvents cmdBrowseModelTest As System.Windows.Forms.Button
+    Friend WithEvents cmdBrowsePrimer As System.Windows.Forms.Button
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents txtPrimer As System.Windows.Forms.TextBox
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
@@ -34,10 +34,10 @@ Partial Public Class frmOptions
         Me.cmdBrowse = New System.Windows.Forms.Button()
         Me.cmdOK = New System.Windows.Forms.Button()
         Me.cmdCancel = New System.Windows.Forms.Button()
-        Me.cmdBrowseOuptut = New System.Windows.Forms.Button()
+        Me.cmdBrowseClustalw = New System.Windows.Forms.Button()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.txtClustalw = New System.Windows.Forms.TextBox()
-        Me.cmdBrowseModelTest = New System.Windows.Forms.Button()
+        Me.cmdBrowsePrimer = New System.Windows.Forms.Button()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.txtPrimer = New System.Windows.Forms.TextBox()
         Me.SuspendLayout()
@@ -82,13 +82,13 @@ Partial Public Class frmOptions
         Me.cmdCancel.TabIndex = 9
         Me.cmdCancel.Text = "Cancel"
         '
-        'cmdBrowseOuptut
+        'cmdBrowseClustalw
         '
-        Me.cmdBrowseOuptut.Location = New System.Drawing.Point(264, 103)
-        Me.cmdBrowseOuptut.Name = "cmdBrowseOuptut"
-        Me.cmdBrowseOuptut.Size = New System.Drawing.Size(72, 24)
-        Me.cmdBrowseOuptut.TabIndex = 12
-        Me.cmdBrowseOuptut.Text = "Browse"
+        Me.cmdBrowseClustalw.Location = New System.Drawing.Point(264, 103)
+        Me.cmdBrowseClustalw.Name = "cmdBrowseClustalw"
+        Me.cmdBrowseClustalw.Size = New System.Drawing.Size(72, 24)
+        Me.cmdBrowseClustalw.TabIndex = 12
+        Me.cmdBrowseClustalw.Text = "Browse"
         '
         'Label2
         '
@@ -106,13 +106,13 @@ Partial Public Class frmOptions
         Me.txtClustalw.Size = New System.Drawing.Size(240, 20)
         Me.txtClustalw.TabIndex = 10
         '
-        'cmdBrowseModelTest
+        'cmdBrowsePrimer
         '
-        Me.cmdBrowseModelTest.Location = New System.Drawing.Point(264, 167)
-        Me.cmdBrowseModelTest.Name = "cmdBrowseModelTest"
-        Me.cmdBrowseModelTest.Size = New System.Drawing.Size(72, 24)
-        Me.cmdBrowseModelTest.TabIndex = 15
-        Me.cmdBrowseModelTest.Text = "Browse"
+        Me.cmdBrowsePrimer.Location = New System.Drawing.Point(264, 167)
+        Me.cmdBrowsePrimer.Name = "cmdBrowsePrimer"
+        Me.cmdBrowsePrimer.Size = New System.Drawing.Size(72, 24)
+        Me.cmdBrowsePrimer.TabIndex = 15
+        Me.cmdBrowsePrimer.Text = "Browse"
         '
         'Label3
         '
@@ -135,10 +135,10 @@ Partial Public Class frmOptions
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.ClientSize = New System.Drawing.Size(344, 253)
         Me.ControlBox = False
-        Me.Controls.Add(Me.cmdBrowseModelTest)
+        Me.Controls.Add(Me.cmdBrowsePrimer)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.txtPrimer)
-        Me.Controls.Add(Me.cmdBrowseOuptut)
+        Me.Controls.Add(Me.cmdBrowseClustalw)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.txtClustalw)
         Me.Controls.Add(Me.cmdCancel)

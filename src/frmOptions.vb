@@ -45,10 +45,7 @@ Partial Public Class frmOptions
 
     End Sub
 
-    ''' <summary>
-    ''' This button fills the Clustalw path.
-    ''' </summary>
-    Private Sub cmdBrowseOuptut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBrowseOuptut.Click
+    Private Sub cmdBrowseClustalw_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBrowseClustalw.Click
 
         Dim frmDir As New FolderBrowserDialog
 
@@ -67,10 +64,7 @@ Partial Public Class frmOptions
 
     End Sub
 
-    ''' <summary>
-    ''' This button fills the Primer path.
-    ''' </summary>
-    Private Sub cmdBrowseModelTest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBrowseModelTest.Click
+    Private Sub cmdBrowsePrimer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBrowsePrimer.Click
         Dim frmDir As New FolderBrowserDialog
 
         frmDir.Description = "Please select the directory containing the Primer application..."

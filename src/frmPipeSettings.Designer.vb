@@ -74,7 +74,7 @@
     Friend WithEvents txtMinLengthPCR As System.Windows.Forms.TextBox
     Friend WithEvents Label18 As System.Windows.Forms.Label
     Friend WithEvents txtProjectPath As System.Windows.Forms.TextBox
-    Friend WithEvents chkBrowseProject As System.Windows.Forms.Button
+    Friend WithEvents cmdBrowseProject As System.Windows.Forms.Button
     Friend WithEvents Label25 As System.Windows.Forms.Label
     Friend WithEvents chkMakeConsensusSeq As System.Windows.Forms.CheckBox
     Friend WithEvents Label8 As System.Windows.Forms.Label
@@ -149,7 +149,7 @@
         Me.Label11 = New System.Windows.Forms.Label()
         Me.txtMaxDibaseFlanking = New System.Windows.Forms.TextBox()
         Me.txtProjectPath = New System.Windows.Forms.TextBox()
-        Me.chkBrowseProject = New System.Windows.Forms.Button()
+        Me.cmdBrowseProject = New System.Windows.Forms.Button()
         Me.Label25 = New System.Windows.Forms.Label()
         Me._Frames_0.SuspendLayout()
         Me._Frames_1.SuspendLayout()
@@ -834,14 +834,14 @@
         Me.txtProjectPath.TabIndex = 47
         Me.txtProjectPath.Text = "C:\"
         '
-        'chkBrowseProject
+        'cmdBrowseProject
         '
-        Me.chkBrowseProject.Location = New System.Drawing.Point(324, 40)
-        Me.chkBrowseProject.Name = "chkBrowseProject"
-        Me.chkBrowseProject.Size = New System.Drawing.Size(62, 22)
-        Me.chkBrowseProject.TabIndex = 48
-        Me.chkBrowseProject.Text = "..."
-        Me.chkBrowseProject.UseVisualStyleBackColor = True
+        Me.cmdBrowseProject.Location = New System.Drawing.Point(324, 40)
+        Me.cmdBrowseProject.Name = "cmdBrowseProject"
+        Me.cmdBrowseProject.Size = New System.Drawing.Size(62, 22)
+        Me.cmdBrowseProject.TabIndex = 48
+        Me.cmdBrowseProject.Text = "..."
+        Me.cmdBrowseProject.UseVisualStyleBackColor = True
         '
         'Label25
         '
@@ -861,7 +861,7 @@
         Me.Controls.Add(Me._Frames_0)
         Me.Controls.Add(Me._Frames_1)
         Me.Controls.Add(Me.Label25)
-        Me.Controls.Add(Me.chkBrowseProject)
+        Me.Controls.Add(Me.cmdBrowseProject)
         Me.Controls.Add(Me.txtProjectPath)
         Me.Controls.Add(Me.cmbPage)
         Me.Controls.Add(Me.cmdCancel)

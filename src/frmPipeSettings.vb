@@ -4,7 +4,7 @@ Public Class frmPipeSettings
     ''' Load runs only before the first display; as the form is hidden rather than closed, the path
     ''' box is refilled from ProjectPath only once.
     ''' </summary>
-    Private Sub frmParsimonySettings_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmPipeSettings_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
         ' Setting the index raises SelectedIndexChanged, which brings the first page to the front.
@@ -41,9 +41,9 @@ Public Class frmPipeSettings
 
     Private Sub cmdOK_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdOK.Click
 
-        Dim test3 As Boolean = False
+        Dim AllChkOK As Boolean = False
 
-        ' Checks run in order and only the first failing one shows its message; test3 becomes True
+        ' Checks run in order and only the first failing one shows its message; AllChkOK becomes True
         ' only when every check passes, so nothing is stored until the whole form is valid.
         If txtProjectPath.Text = "" Or FolderExists(txtProjectPath.Text) = False Then
             MessageBox.Show("You must enter a valid path for your project", "Missing information", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -99,12 +99,12 @@ Public Class frmPipeSettings
         ElseIf Safeval(txtIntervalLength.Text) < 1 Or Safeval(txtIntervalLength.Text) > 10000 Then
             MessageBox.Show("The interval for recursive design must range between 1 and 10000", "Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Else
-            test3 = True
+            AllChkOK = True
         End If
 
         ' Values are stored as the raw box text, not parsed numbers, so the pipeline reads
         ' whatever the user typed as long as it passed the range checks above.
-        If test3 = True Then
+        If AllChkOK = True Then
 
             ProjectPath = txtProjectPath.Text
 
@@ -173,7 +173,7 @@ Public Class frmPipeSettings
 
     End Sub
 
-    Private Sub chkBrowseProject_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkBrowseProject.Click
+    Private Sub cmdBrowseProject_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBrowseProject.Click
         Dim objBrowseFolder As New FolderBrowserDialog
 
         objBrowseFolder.Description = "Please select the directory that contains your project..."
