@@ -4,7 +4,7 @@ Public Class frmAbout
 	
     Private Sub frmAbout_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         ' The version text comes from the assembly product version plus a fixed Beta suffix.
-        lblVersion.Text = "Version " & Application.ProductVersion.ToString & " Beta"
+        lblVersion.Text = "Version " & Application.ProductVersion & " Beta"
 
     End Sub
 

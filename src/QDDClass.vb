@@ -94,7 +94,6 @@ Friend Class QDDClass
     End Sub
 
     Public Function Launch(ByVal QDDloc As String, ByVal message As String) As Boolean
-        Dim ret As Boolean = False
         ' Pumps messages until any previous run has gone idle, so that its end stops only itself.
         While Not idle
             Application.DoEvents()
@@ -110,14 +109,9 @@ Friend Class QDDClass
         ' The log of an earlier run goes first, so that the monitor reads only the new one.
         DeleteFile(logfilename)
         QDDProcess.Start()
-        ret = True
-        If ret Then
-            SetIdle(False)
-            StartMonitor()
-        Else
-            QDDProcess = Nothing
-        End If
-        Return ret
+        SetIdle(False)
+        StartMonitor()
+        Return True
     End Function
 
 	Public Sub StartMonitor()
